@@ -10,6 +10,12 @@ Public Class Form1
         AddHandler Me.Load, AddressOf Form1_Load
     End Sub
 
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        alternatorInstance = New Alternator
+        ' Posted, so that the loop begins on the UI thread once Load has returned and the form shows.
+        BeginInvoke(New MethodInvoker(AddressOf alternatorInstance.alternate))
+    End Sub
+
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
         Dim num As Object
