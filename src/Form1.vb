@@ -41,15 +41,17 @@ Class Alternator
     Public currentValue As Integer
 
     Sub alternate()
-        While True
+        While Application.OpenForms.Count > 0
             If currentValue = 0 Then
                 currentValue = 1
             Else : currentValue = 0
             End If
-            ' DoEvents lets clicks run inside this endless loop; without it the form freezes. The
+            ' DoEvents lets clicks run inside this loop, which lasts while a form is open; without it the form freezes. The
             ' value cannot change while a click handler runs.
             Application.DoEvents()
         End While
+        ' The loop's DoEvents took the quit message, so the program ends here.
+        End
 
     End Sub
 
