@@ -1,7 +1,3 @@
-Imports System.Threading
-Imports WindowsApplication1
-Imports Xunit
-
 Public Class Form1Tests
 
     ' Runs a Form1 by Application.Run on a UI thread of its own and waits until it shows.
