@@ -18,10 +18,8 @@ Public Class Form1
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
-        Dim num As Object
-        num = alternatorInstance.currentValue
         ' Any value other than 1 counts as a zero.
-        If num = 1 Then
+        If alternatorInstance.currentValue = 1 Then
             ones += 1
         Else : zeros += 1
         End If
