@@ -44,8 +44,8 @@ Class Alternator
                 currentValue = 1
             Else : currentValue = 0
             End If
-            ' DoEvents lets clicks run inside this loop, which lasts while a form is open; without it the form freezes. The
-            ' value cannot change while a click handler runs.
+            ' DoEvents lets clicks run inside this loop, which lasts while a form is open; without it
+            ' the form freezes. The value cannot change while a click handler runs.
             Application.DoEvents()
         End While
         ' The loop's DoEvents took the quit message, so the program ends here.
